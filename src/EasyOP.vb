@@ -90,7 +90,7 @@ Public Class EasyOP
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Ssl3 Or SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
 
             Using WC As System.Net.WebClient = New System.Net.WebClient()
-                Dim result As String = WC.DownloadString("https://www.telbezo.example/versions/easyop.git.txt")
+                Dim result As String = WC.DownloadString(If(Environment.GetEnvironmentVariable("EASYOP_VERSIONS_URL"), "https://www.telbezo.example/versions/easyop.git.txt"))
                 If result.Contains("|" + Application.ProductVersion + "|") Then
                     'данная версия присутствует на сервере. Всё ок)
                 Else
