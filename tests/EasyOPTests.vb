@@ -17,6 +17,8 @@ Public Class EasyOPTests
 
     Sub Dispose() Implements IDisposable.Dispose
         form?.Close()
+        File.Delete(record)
+        File.Delete(versions)
     End Sub
 
     ' Runs action while a timer answers each question box with reply; returns the boxes' texts.
