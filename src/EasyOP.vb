@@ -87,7 +87,7 @@ Public Class EasyOP
         Try
             ' This setting applies to the whole process and is made before the download so the
             ' HTTPS request can negotiate one of these protocols.
-            ServicePointManager.SecurityProtocol = SecurityProtocolType.Ssl3 Or SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
 
             Using WC As System.Net.WebClient = New System.Net.WebClient()
                 Dim result As String = WC.DownloadString(If(Environment.GetEnvironmentVariable("EASYOP_VERSIONS_URL"), "https://www.telbezo.example/versions/easyop.git.txt"))
@@ -121,6 +121,7 @@ Public Class EasyOP
         Select Case CType(MsgBox("Вы уверены что хотите выключить компьютер?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выключить компьютер"), System.Windows.Forms.DialogResult)
             Case System.Windows.Forms.DialogResult.Yes
                 ' The return value is ignored, so a failed power-off gives the user no message.
+                EnableShutdownPrivilege()
                 ExitWindowsEx(EWX_POWEROFF, -1)
             Case System.Windows.Forms.DialogResult.No
 
@@ -130,6 +131,7 @@ Public Class EasyOP
     Private Sub reboot_Click(sender As Object, e As EventArgs) Handles reboot.Click
         Select Case CType(MsgBox("Вы уверены что хотите перезагрузить компьютер?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Перезагрузить компьютер"), System.Windows.Forms.DialogResult)
             Case System.Windows.Forms.DialogResult.Yes
+                EnableShutdownPrivilege()
                 ExitWindowsEx(EWX_REBOOT, -1)
             Case System.Windows.Forms.DialogResult.No
 
@@ -182,10 +184,39 @@ Public Class EasyOP
     End Sub
 
     Private Declare Sub keybd_event Lib "user32" _
-     (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
+     (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
 
-    Public Declare Function ExitWindowsEx Lib "user32" (ByVal uFlags As Long,
-            ByVal dwReserved As Long) As Long
+    Public Declare Function ExitWindowsEx Lib "user32" (ByVal uFlags As Integer,
+            ByVal dwReserved As Integer) As Integer
+
+    Private Declare Function OpenProcessToken Lib "advapi32" (ByVal ProcessHandle As IntPtr,
+            ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Boolean
+    Private Declare Function LookupPrivilegeValue Lib "advapi32" Alias "LookupPrivilegeValueA" (ByVal lpSystemName As IntPtr,
+            ByVal lpName As String, ByRef lpLuid As Long) As Boolean
+    Private Declare Function AdjustTokenPrivileges Lib "advapi32" (ByVal TokenHandle As IntPtr, ByVal DisableAllPrivileges As Boolean,
+            ByRef NewState As TOKEN_PRIVILEGES, ByVal BufferLength As Integer, ByVal PreviousState As IntPtr, ByVal ReturnLength As IntPtr) As Boolean
+
+    <Runtime.InteropServices.StructLayout(Runtime.InteropServices.LayoutKind.Sequential, Pack:=4)>
+    Private Structure TOKEN_PRIVILEGES
+        Dim PrivilegeCount As Integer
+        Dim Luid As Long
+        Dim Attributes As Integer
+    End Structure
+
+    ''' <summary>
+    ''' ExitWindowsEx fails unless the shutdown privilege is enabled in the process token.
+    ''' </summary>
+    Private Shared Sub EnableShutdownPrivilege()
+        Const TOKEN_ADJUST_PRIVILEGES As Integer = &H20
+        Const TOKEN_QUERY As Integer = &H8
+        Const SE_PRIVILEGE_ENABLED As Integer = 2
+        Dim token As IntPtr
+        Dim privileges As New TOKEN_PRIVILEGES With {.PrivilegeCount = 1, .Attributes = SE_PRIVILEGE_ENABLED}
+        OpenProcessToken(Process.GetCurrentProcess().Handle, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, token)
+        LookupPrivilegeValue(IntPtr.Zero, "SeShutdownPrivilege", privileges.Luid)
+        AdjustTokenPrivileges(token, False, privileges, 0, IntPtr.Zero, IntPtr.Zero)
+    End Sub
+
     ''' <summary>
     ''' These are bit flags for ExitWindowsEx. EWX_FORCE can be combined with the others using Or.
     ''' </summary>

@@ -68,6 +68,7 @@ Public Class EasyOPTests
     Sub StartShowsThePlainVersionAndAListedVersionAsksNothing()
         Assert.Empty(ShowForm())
         Assert.Equal("build v1.0.0", VersionLabel())
+        Assert.Equal(Net.SecurityProtocolType.Tls Or Net.SecurityProtocolType.Tls11 Or Net.SecurityProtocolType.Tls12, Net.ServicePointManager.SecurityProtocol)
     End Sub
 
     <Fact>
