@@ -116,24 +116,22 @@ Public Class EasyOP
 
     Private Sub ShutDownComputer(sender As Object, e As EventArgs) Handles shutdown.Click
 
-        ' MsgBox returns MsgBoxResult. The cast works because Yes and No have the same values in
-        ' DialogResult (6 and 7). Any other result does nothing.
-        Select Case CType(MsgBox("Вы уверены что хотите выключить компьютер?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выключить компьютер"), System.Windows.Forms.DialogResult)
-            Case System.Windows.Forms.DialogResult.Yes
+        Select Case MsgBox("Вы уверены что хотите выключить компьютер?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Выключить компьютер")
+            Case MsgBoxResult.Yes
                 ' The return value is ignored, so a failed power-off gives the user no message.
                 EnableShutdownPrivilege()
                 ExitWindowsEx(EWX_POWEROFF, -1)
-            Case System.Windows.Forms.DialogResult.No
+            Case MsgBoxResult.No
 
         End Select
     End Sub
 
     Private Sub reboot_Click(sender As Object, e As EventArgs) Handles reboot.Click
-        Select Case CType(MsgBox("Вы уверены что хотите перезагрузить компьютер?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Перезагрузить компьютер"), System.Windows.Forms.DialogResult)
-            Case System.Windows.Forms.DialogResult.Yes
+        Select Case MsgBox("Вы уверены что хотите перезагрузить компьютер?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Перезагрузить компьютер")
+            Case MsgBoxResult.Yes
                 EnableShutdownPrivilege()
                 ExitWindowsEx(EWX_REBOOT, -1)
-            Case System.Windows.Forms.DialogResult.No
+            Case MsgBoxResult.No
 
         End Select
     End Sub
