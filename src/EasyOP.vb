@@ -1,6 +1,5 @@
 Imports System.Net
 Imports Microsoft.VisualBasic.MsgBoxStyle
-Imports EasyOP.EasyOP
 
 Public Class EasyOP
 
@@ -89,7 +88,7 @@ Public Class EasyOP
             ' HTTPS request can negotiate one of these protocols.
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
 
-            Using WC As System.Net.WebClient = New System.Net.WebClient()
+            Using WC As New WebClient()
                 Dim result As String = WC.DownloadString(If(Environment.GetEnvironmentVariable("EASYOP_VERSIONS_URL"), "https://www.telbezo.example/versions/easyop.git.txt"))
                 If result.Contains("|" + Application.ProductVersion + "|") Then
                     'данная версия присутствует на сервере. Всё ок)
