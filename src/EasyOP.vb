@@ -217,7 +217,7 @@ Public Class EasyOP
     ''' <summary>
     ''' These are bit flags for ExitWindowsEx. EWX_FORCE can be combined with the others using Or.
     ''' </summary>
-    Const EWX_LogOff As Integer = 0
+    Const EWX_LOGOFF As Integer = 0
     Const EWX_SHUTDOWN As Integer = 1
     Const EWX_REBOOT As Integer = 2
     Const EWX_FORCE As Integer = 4
